@@ -1,0 +1,51 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents NumericUpDown1 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDown2 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDown3 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDown4 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDown5 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents SerialPort1 As System.IO.Ports.SerialPort
+    Friend WithEvents NumericUpDown6 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDown7 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDown8 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Button1 As System.Windows.Forms.Button
+    Friend WithEvents Button4 As System.Windows.Forms.Button
+    Friend WithEvents MenuStrip1 As System.Windows.Forms.MenuStrip
+    Friend WithEvents VFOToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents VFOAToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents VFOBToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ABToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ModeToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents USBToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents LSBToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AMToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents StepToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PreampToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PREAMP1ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PREAMP2ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PREAMPOFFToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ATT6DBToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ATT12dBToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ATT18DBToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ATTOFFToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToneToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CTCSSToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents DuplexToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents DupOFFToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents DupToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents DupToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AMNarToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents FMToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents FMNToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ENCONDECOFFToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ENCONDECOFFToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SwapABToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SplitONToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SplitOFFToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MToolStripMenuItem2 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MToolStripMenuItem3 As System.Windows.Forms.ToolStripMenuItem
+End Class
