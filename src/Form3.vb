@@ -32,8 +32,8 @@ Public Class Form3
     End Sub
 
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
-        ' The range is 5–99, so a value of 90 gives "PC090;".
-        Povel = "PC0" & NumericUpDown1.Value & ";"
+        ' The range is 5–99, padded to three digits: 5 gives "PC005;" and 90 gives "PC090;".
+        Povel = "PC" & Format(NumericUpDown1.Value, "000") & ";"
         Call Posli_Povel()
     End Sub
 

@@ -1,0 +1,57 @@
+Imports App = Yaesu_Combo.My.MyProject
+Imports Yaesu_Combo
+
+<Collection("Program")>
+Public Class DigiBandTests
+
+    Private Shared Function Texts(menu As ToolStripMenuItem) As String()
+        Return menu.DropDownItems.Cast(Of ToolStripItem)().Select(Function(item) item.Text).ToArray()
+    End Function
+
+    <Fact>
+    Public Sub Digi_Band_opens_with_its_menus_and_the_current_band_and_mode()
+        Program.OnUi(Sub() App.Forms.Form1.DigiBandToolStripMenuItem.PerformClick())
+        Try
+            Assert.True(Program.ReadUi(Function() App.Forms.Form2.Visible))
+            Assert.Equal(Module1.band & " m " & Module1.digimode, Program.ReadUi(Function() App.Forms.Form2.Label4.Text))
+            Assert.Equal({"Band", "Mode", "SET for USB", "ENTER"}, Program.ReadUi(Function() App.Forms.Form2.MenuStrip1.Items.Cast(Of ToolStripItem)().Select(Function(item) item.Text).ToArray()))
+            Assert.Equal({"160 m", "80 m", "40 m", "30 m", "20 m", "17 m", "15 m", "12 m", "10 m", "6 m", "4 m"}, Program.ReadUi(Function() Texts(App.Forms.Form2.BandToolStripMenuItem)))
+            Assert.Equal({"RTTY", "MFSK16", "PSK", "FT8", "WSPR"}, Program.ReadUi(Function() Texts(App.Forms.Form2.ModeToolStripMenuItem)))
+        Finally
+            Program.OnUi(Sub() App.Forms.Form2.Close())
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub Band_and_Mode_items_only_update_the_label()
+        Assert.Empty(Program.Sent(Sub()
+                                      App.Forms.Form1.DigiBandToolStripMenuItem.PerformClick()
+                                      App.Forms.Form2.MToolStripMenuItem2.PerformClick()
+                                      App.Forms.Form2.FT8ToolStripMenuItem.PerformClick()
+                                  End Sub))
+        Assert.Equal("40 m FT8", Program.ReadUi(Function() App.Forms.Form2.Label4.Text))
+        Program.OnUi(Sub() App.Forms.Form2.Close())
+    End Sub
+
+    <Fact>
+    Public Sub Enter_sends_the_pair_shows_it_and_closes_the_window()
+        Dim window As Form2 = Program.ReadUi(Function()
+                                                 App.Forms.Form1.DigiBandToolStripMenuItem.PerformClick()
+                                                 App.Forms.Form2.MToolStripMenuItem2.PerformClick()
+                                                 App.Forms.Form2.FT8ToolStripMenuItem.PerformClick()
+                                                 Return App.Forms.Form2
+                                             End Function)
+        Assert.Equal({"FA007074000;"}, Program.Sent(Sub() window.ENTERToolStripMenuItem.PerformClick()))
+        Assert.Equal("0707400", Program.ReadUi(Function() String.Concat(App.Forms.Form1.NumericUpDown2.Value, App.Forms.Form1.NumericUpDown3.Value, App.Forms.Form1.NumericUpDown4.Value, App.Forms.Form1.NumericUpDown5.Value, App.Forms.Form1.NumericUpDown6.Value, App.Forms.Form1.NumericUpDown7.Value, App.Forms.Form1.NumericUpDown8.Value)))
+        Assert.True(Program.ReadUi(Function() window.IsDisposed))
+    End Sub
+
+    <Fact>
+    Public Sub SET_for_USB_sends_its_five_commands_in_order()
+        Assert.Equal({"MD02;", "PC080;", "AG0042;", "SQ0100;", "RG0255;"}, Program.Sent(Sub()
+                                                                                           App.Forms.Form1.DigiBandToolStripMenuItem.PerformClick()
+                                                                                           App.Forms.Form2.SETForUSBToolStripMenuItem.PerformClick()
+                                                                                           App.Forms.Form2.Close()
+                                                                                       End Sub))
+    End Sub
+End Class
