@@ -54,6 +54,7 @@ Public Class Program
     End Function
 
     Public Shared Function StartRadio(port As String) As Process
+        File.Delete(port)
         Dim radio As Process = Process.Start("socat", "pty,link=" & port & ",raw,echo=0 ""EXEC:mono " & StandIn("Radio") & " 014074000 " & port & ".log""")
         While Not File.Exists(port)
             Thread.Sleep(50)
