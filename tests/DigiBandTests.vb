@@ -4,8 +4,8 @@ Imports Yaesu_Combo
 <Collection("Program")>
 Public Class DigiBandTests
 
-    Private Shared Function Texts(menu As ToolStripMenuItem) As String()
-        Return menu.DropDownItems.Cast(Of ToolStripItem)().Select(Function(item) item.Text).ToArray()
+    Private Shared Function Texts(items As ToolStripItemCollection) As String()
+        Return items.Cast(Of ToolStripItem)().Select(Function(item) item.Text).ToArray()
     End Function
 
     <Fact>
@@ -14,9 +14,9 @@ Public Class DigiBandTests
         Try
             Assert.True(Program.ReadUi(Function() App.Forms.Form2.Visible))
             Assert.Equal(Module1.band & " m " & Module1.digimode, Program.ReadUi(Function() App.Forms.Form2.Label4.Text))
-            Assert.Equal({"Band", "Mode", "SET for USB", "ENTER"}, Program.ReadUi(Function() App.Forms.Form2.MenuStrip1.Items.Cast(Of ToolStripItem)().Select(Function(item) item.Text).ToArray()))
-            Assert.Equal({"160 m", "80 m", "40 m", "30 m", "20 m", "17 m", "15 m", "12 m", "10 m", "6 m", "4 m"}, Program.ReadUi(Function() Texts(App.Forms.Form2.BandToolStripMenuItem)))
-            Assert.Equal({"RTTY", "MFSK16", "PSK", "FT8", "WSPR"}, Program.ReadUi(Function() Texts(App.Forms.Form2.ModeToolStripMenuItem)))
+            Assert.Equal({"Band", "Mode", "SET for USB", "ENTER"}, Program.ReadUi(Function() Texts(App.Forms.Form2.MenuStrip1.Items)))
+            Assert.Equal({"160 m", "80 m", "40 m", "30 m", "20 m", "17 m", "15 m", "12 m", "10 m", "6 m", "4 m"}, Program.ReadUi(Function() Texts(App.Forms.Form2.BandToolStripMenuItem.DropDownItems)))
+            Assert.Equal({"RTTY", "MFSK16", "PSK", "FT8", "WSPR"}, Program.ReadUi(Function() Texts(App.Forms.Form2.ModeToolStripMenuItem.DropDownItems)))
         Finally
             Program.OnUi(Sub() App.Forms.Form2.Close())
         End Try
@@ -42,7 +42,7 @@ Public Class DigiBandTests
                                                  Return App.Forms.Form2
                                              End Function)
         Assert.Equal({"FA007074000;"}, Program.Sent(Sub() window.ENTERToolStripMenuItem.PerformClick()))
-        Assert.Equal("0707400", Program.ReadUi(Function() String.Concat(App.Forms.Form1.NumericUpDown2.Value, App.Forms.Form1.NumericUpDown3.Value, App.Forms.Form1.NumericUpDown4.Value, App.Forms.Form1.NumericUpDown5.Value, App.Forms.Form1.NumericUpDown6.Value, App.Forms.Form1.NumericUpDown7.Value, App.Forms.Form1.NumericUpDown8.Value)))
+        Assert.Equal("0707400", Program.ReadUi(Function() Program.Digits(App.Forms.Form1)))
         Assert.True(Program.ReadUi(Function() window.IsDisposed))
     End Sub
 

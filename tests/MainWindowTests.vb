@@ -11,10 +11,6 @@ Public Class MainWindowTests
         Next
     End Sub
 
-    Private Shared Function Digits(window As Form1) As String
-        Return String.Concat(window.NumericUpDown2.Value, window.NumericUpDown3.Value, window.NumericUpDown4.Value, window.NumericUpDown5.Value, window.NumericUpDown6.Value, window.NumericUpDown7.Value, window.NumericUpDown8.Value)
-    End Function
-
     <Fact>
     Public Sub Program_starts_with_Form1_as_its_main_window()
         Assert.Equal("FT-710 controller, v1.1, PELVELIN", Program.StartTitle)
@@ -89,7 +85,7 @@ Public Class MainWindowTests
             (Function(f) f.KHzAMToolStripMenuItem, {"MD05;", "AG0042;", "SQ0100;", "FA000954000;"})}
         For Each row In table
             Assert.Equal(row.Commands, Program.Sent(Sub() row.Item(App.Forms.Form1).PerformClick()))
-            Assert.Equal(row.Commands.Last().Substring(3, 7), Program.ReadUi(Function() Digits(App.Forms.Form1)))
+            Assert.Equal(row.Commands.Last().Substring(3, 7), Program.ReadUi(Function() Program.Digits(App.Forms.Form1)))
         Next
     End Sub
 
@@ -101,7 +97,7 @@ Public Class MainWindowTests
                          SetDigits(App.Forms.Form1, 0, 0, 0, 0, 0, 0, 0)
                      End Sub)
         Assert.Equal({"FA;"}, Program.Sent(Sub() App.Forms.Form1.Button6.PerformClick()))
-        Assert.Equal("2107400", Program.ReadUi(Function() Digits(App.Forms.Form1)))
+        Assert.Equal("2107400", Program.ReadUi(Function() Program.Digits(App.Forms.Form1)))
         Assert.Equal("FA;FA021074000;", Program.ReadUi(Function()
                                                              App.Forms.Form1.TestCOMToolStripMenuItem.PerformClick()
                                                              Return App.Forms.Form1.Text

@@ -49,6 +49,11 @@ Public Class Program
         Return If(File.Exists(log), File.ReadAllLines(log).Skip(before).ToArray(), New String() {})
     End Function
 
+    ''' <summary>The seven digits the main window's spinners show, NumericUpDown2 to 8.</summary>
+    Public Shared Function Digits(window As Yaesu_Combo.Form1) As String
+        Return String.Concat(window.NumericUpDown2.Value, window.NumericUpDown3.Value, window.NumericUpDown4.Value, window.NumericUpDown5.Value, window.NumericUpDown6.Value, window.NumericUpDown7.Value, window.NumericUpDown8.Value)
+    End Function
+
     Private Shared Function StandIn(name As String) As String
         Return Path.GetFullPath(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "../../../../stubs", name.ToLower(), "bin/Debug/net48", name & ".exe"))
     End Function
