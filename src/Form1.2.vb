@@ -15,27 +15,31 @@ Partial Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' Sends Povel as ASCII and puts the command and reply in the title bar. There is no Try here,
-    ''' so an Open failure (missing or busy port) goes back to the caller.
+    ''' Sends Povel as ASCII and puts the command and reply in the title bar. A failure, such as a
+    ''' missing or busy port, is shown in the title instead.
     ''' </summary>
     Private Sub Posli_Povel()
         ' Every command reopens the port, so it always starts from a closed state and is left
         ' closed afterwards.
         SerialPort1.Close()
-        SerialPort1.Open()
-        Dim cmd As Byte()
-        cmd = System.Text.Encoding.ASCII.GetBytes(Povel)
-        ' The count is the string length, which only equals the byte count while Povel is plain
-        ' ASCII.
-        SerialPort1.BaseStream.Write(cmd, 0, Povel.Length)
-        SerialPort1.BaseStream.Flush()
-        ' The reply is not read until it ends. Anything that arrives after 300 ms is missed, and
-        ' Fvfoa may be empty. This blocks the UI thread for each command; F27M sends five, about
-        ' 1.5 s.
-        Thread.Sleep(300) 'waiting for answer
-        Fvfoa = SerialPort1.ReadExisting()
-        SerialPort1.Close()
-        Text = Povel + Fvfoa
+        Try
+            SerialPort1.Open()
+            Dim cmd As Byte()
+            cmd = System.Text.Encoding.ASCII.GetBytes(Povel)
+            ' The count is the string length, which only equals the byte count while Povel is plain
+            ' ASCII.
+            SerialPort1.BaseStream.Write(cmd, 0, Povel.Length)
+            SerialPort1.BaseStream.Flush()
+            ' The reply is not read until it ends. Anything that arrives after 300 ms is missed, and
+            ' Fvfoa may be empty. This blocks the UI thread for each command; F27M sends five, about
+            ' 1.5 s.
+            Thread.Sleep(300) 'waiting for answer
+            Fvfoa = SerialPort1.ReadExisting()
+            SerialPort1.Close()
+            Text = Povel + Fvfoa
+        Catch ex As Exception
+            Text = "Failure:" + ex.Message
+        End Try
     End Sub
 
     ''' <summary>

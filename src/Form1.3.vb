@@ -13,9 +13,9 @@ Partial Public Class Form1
         ' displayed.
         Text = Module1.OdpovedTCP
 
-        ' Substring(0, 3) throws ArgumentOutOfRangeException when the reply is shorter than three
-        ' characters, including an empty reply.
-        If Module1.OdpovedTCP.Substring(0, 3) = "VFO" Then
+        ' A reply shorter than three characters, including the empty one after a failure, is a
+        ' mismatch.
+        If Module1.OdpovedTCP.StartsWith("VFO") Then
             TextBox1.BackColor = Color.LightSeaGreen
         Else
             TextBox1.BackColor = Color.Red
@@ -35,12 +35,14 @@ Partial Public Class Form1
 
         Call Module1.SendSDR()
 
-        ' Drops the last character of the reply. An empty reply makes the length -1, and Substring
-        ' throws.
+        ' Drops the last character of the reply. An empty reply, also after a failure, has nothing
+        ' to copy.
+        If Module1.OdpovedTCP = "" Then Exit Sub
         Module1.ModeSDR = Module1.OdpovedTCP.Substring(0, (Module1.OdpovedTCP.Length) - 1)
         ' Only five SDR modes are mapped. Note that SDR "WFM" becomes MD04 labelled FM, while SDR
-        ' "FM" becomes MD0B labelled FM-N. Any other mode leaves Povel and Label1 unchanged, and
-        ' Posli_Povel is still called with the earlier command.
+        ' "FM" becomes MD0B labelled FM-N. Any other mode leaves Label1 unchanged and sends no
+        ' mode command.
+        Module1.Povel = ""
         If Module1.ModeSDR = "WFM" Then
             Module1.Povel = "MD04;"
             Label1.Text = "FM"
@@ -61,14 +63,14 @@ Partial Public Class Form1
             Module1.Povel = "MD05;"
             Label1.Text = "AM"
         End If
-        Call Posli_Povel()
+        If Module1.Povel <> "" Then Call Posli_Povel()
 
         Module1.PovelSDR = "f"
 
         Call Module1.SendSDR()
 
-        ' Same trailing-character strip as the mode reply, with the same exception on an empty
-        ' reply.
+        ' Same trailing-character strip as the mode reply, and the same stop on an empty reply.
+        If Module1.OdpovedTCP = "" Then Exit Sub
         Module1.FvfoSDR = Module1.OdpovedTCP.Substring(0, (Module1.OdpovedTCP.Length) - 1)
 
         ' Left-pads the frequency digits to nine after "FA". For example, "7074000" (7 digits)
@@ -468,7 +470,13 @@ Partial Public Class Form1
         ' SerialPort.Open throws InvalidOperationException on a port that is already open, so it
         ' is closed first.
         SerialPort1.Close()
-        SerialPort1.Open()
+        ' A missing or busy port shows the failure in the title and leaves the spinners as they are.
+        Try
+            SerialPort1.Open()
+        Catch ex As Exception
+            Text = "Failure:" + ex.Message
+            Exit Sub
+        End Try
         ' ReadExisting does not wait. It returns only bytes already buffered, which may be none,
         ' and that result replaces Fvfoa.
         Module1.Fvfoa = SerialPort1.ReadExisting()

@@ -17,24 +17,28 @@ Public Class Form2
 
     Private Sub Posli_Povel()
         SerialPort1.Close()
-        ' The port is reopened for every command. If it is missing or in use, Open throws here and
-        ' nothing is sent.
-        SerialPort1.Open()
-        Dim text As Byte() = System.Text.ASCIIEncoding.ASCII.GetBytes(Povel)
-        ' ASCII encodes one byte per character, so Povel.Length equals the byte count; any
-        ' non-ASCII character still becomes one byte.
-        SerialPort1.BaseStream.Write(text, 0, Povel.Length)
-        SerialPort1.BaseStream.Flush()
-        ' Blocks the UI thread for 300 ms on every send, so the five-command preset freezes the
-        ' window for about 1.5 seconds.
-        Threading.Thread.Sleep(300)
-        SerialPort1.Close()
+        ' The port is reopened for every command. If it is missing or in use, nothing is sent and
+        ' the main window's title shows the failure.
+        Try
+            SerialPort1.Open()
+            Dim text As Byte() = System.Text.ASCIIEncoding.ASCII.GetBytes(Povel)
+            ' ASCII encodes one byte per character, so Povel.Length equals the byte count; any
+            ' non-ASCII character still becomes one byte.
+            SerialPort1.BaseStream.Write(text, 0, Povel.Length)
+            SerialPort1.BaseStream.Flush()
+            ' Blocks the UI thread for 300 ms on every send, so the five-command preset freezes the
+            ' window for about 1.5 seconds.
+            Threading.Thread.Sleep(300)
+            SerialPort1.Close()
+        Catch ex As Exception
+            Form1.Text = "Failure:" + ex.Message
+        End Try
     End Sub
     Private Sub Vyber_band_digimod()
         ' The lookup key joins both selections, e.g. "40" & "FT8" gives "40FT8". If no entry
-        ' matches, such as when a band or mode was never picked, Povel keeps whatever it last
-        ' held, and that is what gets sent.
+        ' matches, such as the main window's CB or MW band, Povel stays empty and nothing is sent.
         banddigimode = band & digimode
+        Povel = ""
         ' Each command is "FA", a nine-digit frequency in hertz, then ";". For example, 001838500
         ' is 1,838,500 Hz, or 1.8385 MHz.
         If banddigimode = "160MFSK" Then Povel = "FA001838500;"
@@ -186,8 +190,10 @@ Public Class Form2
         ' This must run before Posli_Povel so that Povel holds the frequency command and not the
         ' previous command.
         Vyber_band_digimod()
-        NastavDisplay()
-        Posli_Povel()
+        If Povel <> "" Then
+            NastavDisplay()
+            Posli_Povel()
+        End If
         ' The window closes straight after the send, so each band and mode change needs a new
         ' Form2.
         Me.Close()

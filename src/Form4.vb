@@ -9,13 +9,17 @@ Public Class Form4
     Private Sub Posli_Povel()
         ' The port stays open only for one command, which leaves it free for Form3.
         SerialPort1.Close()
-        SerialPort1.Open()
+        Try
+            SerialPort1.Open()
 
-        Dim data As Byte() = System.Text.Encoding.ASCII.GetBytes(Povel)
-        SerialPort1.BaseStream.Write(data, 0, Povel.Length)
-        SerialPort1.BaseStream.Flush()
-        System.Threading.Thread.Sleep(300)
-        SerialPort1.Close()
+            Dim data As Byte() = System.Text.Encoding.ASCII.GetBytes(Povel)
+            SerialPort1.BaseStream.Write(data, 0, Povel.Length)
+            SerialPort1.BaseStream.Flush()
+            System.Threading.Thread.Sleep(300)
+            SerialPort1.Close()
+        Catch ex As Exception
+            Form1.Text = "Failure:" + ex.Message
+        End Try
     End Sub
 #End Region
 

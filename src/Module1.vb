@@ -21,7 +21,7 @@ Module Module1
     ''' <summary>
     ''' Sends PovelSDR plus a line feed to the local TCP port and shows one reply in Form1's title.
     ''' Only the bytes from the first Read are kept, at most 1025. On any failure the title shows
-    ''' the message and OdpovedTCP keeps its old value.
+    ''' the message, the connection is closed and OdpovedTCP is emptied.
     ''' </summary>
     Sub SendSDR()
         Dim serverStream As System.Net.Sockets.NetworkStream
@@ -29,9 +29,9 @@ Module Module1
         Dim sendbytes As [Byte]()
         Dim ansi As [Byte]()
         Dim bytes As Integer
+        Dim client As New System.Net.Sockets.TcpClient
 
         Try
-            Dim client As New System.Net.Sockets.TcpClient
             ' A non-numeric jmenoTCPportu throws here and lands in the Catch.
             client.Connect("127.0.0.1", CInt(jmenoTCPportu)) 'connect to remote host
 
@@ -52,6 +52,8 @@ Module Module1
             serverStream.Close()
             client.Close()
         Catch ex As Exception
+            client.Close()
+            OdpovedTCP = ""
             Form1.Text = "Failure:" + ex.Message
         End Try
     End Sub

@@ -34,7 +34,7 @@ Public Class DigiBandTests
     End Sub
 
     <Fact>
-    Public Sub Enter_sends_the_pair_shows_it_and_closes_the_window()
+    Public Sub Enter_sends_the_pair_shows_it_and_closes_the_window_and_sends_nothing_for_an_unlisted_band()
         Dim window As Form2 = Program.ReadUi(Function()
                                                  App.Forms.Form1.DigiBandToolStripMenuItem.PerformClick()
                                                  App.Forms.Form2.MToolStripMenuItem2.PerformClick()
@@ -43,6 +43,14 @@ Public Class DigiBandTests
                                              End Function)
         Assert.Equal({"FA007074000;"}, Program.Sent(Sub() window.ENTERToolStripMenuItem.PerformClick()))
         Assert.Equal("0707400", Program.ReadUi(Function() Program.Digits(App.Forms.Form1)))
+        Assert.True(Program.ReadUi(Function() window.IsDisposed))
+        window = Program.ReadUi(Function()
+                                    App.Forms.Form1.KHzAMToolStripMenuItem.PerformClick()
+                                    App.Forms.Form1.ABToolStripMenuItem.PerformClick()
+                                    App.Forms.Form1.DigiBandToolStripMenuItem.PerformClick()
+                                    Return App.Forms.Form2
+                                End Function)
+        Assert.Empty(Program.Sent(Sub() window.ENTERToolStripMenuItem.PerformClick()))
         Assert.True(Program.ReadUi(Function() window.IsDisposed))
     End Sub
 

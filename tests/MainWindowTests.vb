@@ -130,6 +130,39 @@ Public Class MainWindowTests
     End Sub
 
     <Fact>
+    Public Sub Commands_to_a_missing_port_show_the_failure_in_the_title()
+        Dim failed As Func(Of Action, Boolean) = Function(work) Program.ReadUi(Function()
+                                                                                   App.Forms.Form1.Text = ""
+                                                                                   work()
+                                                                                   Return App.Forms.Form1.Text.StartsWith("Failure:")
+                                                                               End Function)
+        Program.OnUi(Sub() App.Forms.Form1.COM11ToolStripMenuItem.PerformClick())
+        Try
+            Assert.True(failed(Sub() App.Forms.Form1.ABToolStripMenuItem.PerformClick()))
+            Assert.True(failed(Sub() App.Forms.Form1.Button6.PerformClick()))
+            Assert.True(failed(Sub()
+                                   App.Forms.Form1.VíceToolStripMenuItem.PerformClick()
+                                   App.Forms.Form3.Button3.PerformClick()
+                                   App.Forms.Form3.Close()
+                               End Sub))
+            Assert.True(failed(Sub()
+                                   App.Forms.Form1.SQ15ToolStripMenuItem1.PerformClick()
+                                   App.Forms.Form4.Button3.PerformClick()
+                                   App.Forms.Form4.Close()
+                               End Sub))
+            Dim window As Form2 = Program.ReadUi(Function()
+                                                     App.Forms.Form1.DigiBandToolStripMenuItem.PerformClick()
+                                                     App.Forms.Form2.MToolStripMenuItem2.PerformClick()
+                                                     Return App.Forms.Form2
+                                                 End Function)
+            Assert.True(failed(Sub() window.ENTERToolStripMenuItem.PerformClick()))
+            Assert.True(Program.ReadUi(Function() window.IsDisposed))
+        Finally
+            Program.OnUi(Sub() App.Forms.Form1.COM3ToolStripMenuItem.PerformClick())
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub Power_window_sends_PC_with_three_digits()
         Assert.Equal({"PC005;", "PC050;"}, Program.Sent(Sub()
                                                             App.Forms.Form1.VíceToolStripMenuItem.PerformClick()

@@ -1,5 +1,6 @@
 Imports System.Net
 Imports System.Net.Sockets
+Imports System.Text
 Imports App = Yaesu_Combo.My.MyProject
 
 ''' <summary>
@@ -79,6 +80,24 @@ Public Class Program
             End Try
         End While
         Return sdr
+    End Function
+
+    ''' <summary>
+    ''' A loopback server that reads one query on each connection and answers it with the next reply; an
+    ''' empty reply closes the connection unanswered.
+    ''' </summary>
+    Public Shared Function Answering(ParamArray replies As String()) As TcpListener
+        Dim listener As New TcpListener(IPAddress.Loopback, 0)
+        listener.Start()
+        Task.Run(Sub()
+                     For Each reply As String In replies
+                         Using client As TcpClient = listener.AcceptTcpClient()
+                             client.GetStream().Read(New Byte(99) {}, 0, 100)
+                             client.GetStream().Write(Encoding.ASCII.GetBytes(reply), 0, reply.Length)
+                         End Using
+                     Next
+                 End Sub)
+        Return listener
     End Function
 
     ''' <summary>A loopback port where nothing listens.</summary>

@@ -1,6 +1,5 @@
 Imports System.Net
 Imports System.Net.Sockets
-Imports System.Text
 Imports App = Yaesu_Combo.My.MyProject
 Imports Yaesu_Combo
 
@@ -26,18 +25,14 @@ Public Class SdrTests
     Public Sub Test_TCP_turns_the_box_green_on_a_VFO_reply_and_red_otherwise()
         Assert.Equal(Color.LightSeaGreen, TestTcp())
         Assert.Equal("VFOA" & vbLf, Program.ReadUi(Function() App.Forms.Form1.Text))
-        Dim other As New TcpListener(IPAddress.Loopback, 0)
-        other.Start()
-        Dim answer As Task = Task.Run(Sub()
-                                          Using client As TcpClient = other.AcceptTcpClient()
-                                              client.GetStream().Read(New Byte(99) {}, 0, 100)
-                                              client.GetStream().Write(Encoding.ASCII.GetBytes("RPRT -1" & vbLf), 0, 8)
-                                          End Using
-                                      End Sub)
+        Dim other As TcpListener = Program.Answering("RPRT -1" & vbLf, "")
         Try
+            SetTcpPort(Program.FreePort())
+            Assert.Equal(Color.Red, TestTcp())
             SetTcpPort(CType(other.LocalEndpoint, IPEndPoint).Port)
             Assert.Equal(Color.Red, TestTcp())
             Assert.Equal("", Module1.OdpovedTCP)
+            Assert.Equal(Color.Red, TestTcp())
         Finally
             SetTcpPort(4532)
             other.Stop()
@@ -71,6 +66,28 @@ Public Class SdrTests
         Assert.Equal({"MD02;", "FA007074000;"}, Program.Sent(Sub() App.Forms.Form1.Button4.PerformClick()))
         Assert.Equal("USB", Program.ReadUi(Function() App.Forms.Form1.Label1.Text))
         Assert.Equal(7D, Program.ReadUi(Function() App.Forms.Form1.NumericUpDown3.Value))
+    End Sub
+
+    <Fact>
+    Public Sub R_ENTER_sends_no_mode_for_an_unmapped_mode_and_stops_at_an_empty_reply()
+        Dim port As Integer = Program.FreePort()
+        Dim sdr As Process = Program.StartSdr(port, "7030000", "CW")
+        Dim emptyMode As TcpListener = Program.Answering("")
+        Dim emptyFrequency As TcpListener = Program.Answering("USB" & vbLf, "")
+        Try
+            SetTcpPort(port)
+            Program.Sent(Sub() App.Forms.Form1.ABToolStripMenuItem.PerformClick())
+            Assert.Equal({"FA007030000;"}, Program.Sent(Sub() App.Forms.Form1.Button4.PerformClick()))
+            SetTcpPort(CType(emptyMode.LocalEndpoint, IPEndPoint).Port)
+            Assert.Empty(Program.Sent(Sub() App.Forms.Form1.Button4.PerformClick()))
+            SetTcpPort(CType(emptyFrequency.LocalEndpoint, IPEndPoint).Port)
+            Assert.Equal({"MD02;"}, Program.Sent(Sub() App.Forms.Form1.Button4.PerformClick()))
+        Finally
+            SetTcpPort(4532)
+            sdr.Kill()
+            emptyMode.Stop()
+            emptyFrequency.Stop()
+        End Try
     End Sub
 
     <Fact>
