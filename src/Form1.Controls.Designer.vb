@@ -21,7 +21,7 @@ Partial Class Form1
     Friend WithEvents USBToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents LSBToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents AMToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents StepToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents BandToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents PreampToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents PREAMP1ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents PREAMP2ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
@@ -31,16 +31,16 @@ Partial Class Form1
     Friend WithEvents ATT18DBToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ATTOFFToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToneToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents CTCSSToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToneOFFToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents DuplexToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents DupOFFToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents DupToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents DupToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents DupMinusToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents DupPlusToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents AMNarToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents FMToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents FMNToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ENCONDECOFFToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ENCONDECOFFToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ENCONDECONToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents SwapABToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents SplitONToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents SplitOFFToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem

@@ -34,7 +34,7 @@ Partial Class Form1
         Me.AMNarToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.FMToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.FMNToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.StepToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.BandToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.MToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.MToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
         Me.MToolStripMenuItem2 = New System.Windows.Forms.ToolStripMenuItem()
@@ -57,13 +57,13 @@ Partial Class Form1
         Me.ATT18DBToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ATTOFFToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToneToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.CTCSSToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ToneOFFToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ENCONDECOFFToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ENCONDECOFFToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ENCONDECONToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.DuplexToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.DupOFFToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.DupToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.DupToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.DupMinusToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.DupPlusToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.WidthToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.HzToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.HzToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
@@ -74,14 +74,14 @@ Partial Class Form1
         Me.HzToolStripMenuItem6 = New System.Windows.Forms.ToolStripMenuItem()
         Me.HzToolStripMenuItem7 = New System.Windows.Forms.ToolStripMenuItem()
         Me.DigiBandToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.AudioToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.GainSQToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.MuteToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.AudioToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.Audio20ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.RFMaxToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.RF50ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.RF70ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.SQ15ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.SQ15ToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.SQ100ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.SQ12ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.SQOpenToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.SQMoreToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.Label3 = New System.Windows.Forms.Label()
         Me.Label4 = New System.Windows.Forms.Label()
         Me.MenuStrip2 = New System.Windows.Forms.MenuStrip()
@@ -102,19 +102,19 @@ Partial Class Form1
         Me.ALCToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.VDdToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.RFPowerToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.WattToolStripMenuItem6 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.WattToolStripMenuItem7 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.WattToolStripMenuItem8 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.WattToolStripMenuItem9 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.Watt10ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.Watt30ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.Watt50ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.Watt80ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.VíceToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.TunerToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.StartToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ONToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.OFFToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.TXToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.TXONToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.TXOFFToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ToolStripMenuItem2 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.RadioToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.RadioONToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.RadioOFFToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.PelvelinAndFT710ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
@@ -279,7 +279,7 @@ Partial Class Form1
         '
         Me.MenuStrip1.BackColor = System.Drawing.Color.FromArgb(CType(CType(128, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(128, Byte), Integer))
         Me.MenuStrip1.Dock = System.Windows.Forms.DockStyle.None
-        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.VFOToolStripMenuItem, Me.ModeToolStripMenuItem, Me.StepToolStripMenuItem, Me.PreampToolStripMenuItem, Me.ToneToolStripMenuItem, Me.DuplexToolStripMenuItem, Me.WidthToolStripMenuItem, Me.DigiBandToolStripMenuItem, Me.AudioToolStripMenuItem})
+        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.VFOToolStripMenuItem, Me.ModeToolStripMenuItem, Me.BandToolStripMenuItem, Me.PreampToolStripMenuItem, Me.ToneToolStripMenuItem, Me.DuplexToolStripMenuItem, Me.WidthToolStripMenuItem, Me.DigiBandToolStripMenuItem, Me.GainSQToolStripMenuItem})
         Me.MenuStrip1.Location = New System.Drawing.Point(-3, 32)
         Me.MenuStrip1.Name = "MenuStrip1"
         Me.MenuStrip1.Size = New System.Drawing.Size(541, 28)
@@ -373,12 +373,12 @@ Partial Class Form1
         Me.FMNToolStripMenuItem.Size = New System.Drawing.Size(118, 24)
         Me.FMNToolStripMenuItem.Text = "FM-N"
         '
-        'StepToolStripMenuItem
+        'BandToolStripMenuItem
         '
-        Me.StepToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.MToolStripMenuItem, Me.MToolStripMenuItem1, Me.MToolStripMenuItem2, Me.MToolStripMenuItem3, Me.MToolStripMenuItem4, Me.MToolStripMenuItem5, Me.MToolStripMenuItem6, Me.MToolStripMenuItem7, Me.MToolStripMenuItem8, Me.MToolStripMenuItem9, Me.MToolStripMenuItem10, Me.CB3ToolStripMenuItem, Me.KHzAMToolStripMenuItem})
-        Me.StepToolStripMenuItem.Name = "StepToolStripMenuItem"
-        Me.StepToolStripMenuItem.Size = New System.Drawing.Size(55, 24)
-        Me.StepToolStripMenuItem.Text = "Band"
+        Me.BandToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.MToolStripMenuItem, Me.MToolStripMenuItem1, Me.MToolStripMenuItem2, Me.MToolStripMenuItem3, Me.MToolStripMenuItem4, Me.MToolStripMenuItem5, Me.MToolStripMenuItem6, Me.MToolStripMenuItem7, Me.MToolStripMenuItem8, Me.MToolStripMenuItem9, Me.MToolStripMenuItem10, Me.CB3ToolStripMenuItem, Me.KHzAMToolStripMenuItem})
+        Me.BandToolStripMenuItem.Name = "BandToolStripMenuItem"
+        Me.BandToolStripMenuItem.Size = New System.Drawing.Size(55, 24)
+        Me.BandToolStripMenuItem.Text = "Band"
         '
         'MToolStripMenuItem
         '
@@ -512,16 +512,16 @@ Partial Class Form1
         '
         'ToneToolStripMenuItem
         '
-        Me.ToneToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.CTCSSToolStripMenuItem, Me.ENCONDECOFFToolStripMenuItem, Me.ENCONDECOFFToolStripMenuItem1})
+        Me.ToneToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToneOFFToolStripMenuItem, Me.ENCONDECOFFToolStripMenuItem, Me.ENCONDECONToolStripMenuItem})
         Me.ToneToolStripMenuItem.Name = "ToneToolStripMenuItem"
         Me.ToneToolStripMenuItem.Size = New System.Drawing.Size(53, 24)
         Me.ToneToolStripMenuItem.Text = "Tone"
         '
-        'CTCSSToolStripMenuItem
+        'ToneOFFToolStripMenuItem
         '
-        Me.CTCSSToolStripMenuItem.Name = "CTCSSToolStripMenuItem"
-        Me.CTCSSToolStripMenuItem.Size = New System.Drawing.Size(195, 24)
-        Me.CTCSSToolStripMenuItem.Text = "Tone OFF"
+        Me.ToneOFFToolStripMenuItem.Name = "ToneOFFToolStripMenuItem"
+        Me.ToneOFFToolStripMenuItem.Size = New System.Drawing.Size(195, 24)
+        Me.ToneOFFToolStripMenuItem.Text = "Tone OFF"
         '
         'ENCONDECOFFToolStripMenuItem
         '
@@ -529,15 +529,15 @@ Partial Class Form1
         Me.ENCONDECOFFToolStripMenuItem.Size = New System.Drawing.Size(195, 24)
         Me.ENCONDECOFFToolStripMenuItem.Text = "ENC ON/DEC OFF"
         '
-        'ENCONDECOFFToolStripMenuItem1
+        'ENCONDECONToolStripMenuItem
         '
-        Me.ENCONDECOFFToolStripMenuItem1.Name = "ENCONDECOFFToolStripMenuItem1"
-        Me.ENCONDECOFFToolStripMenuItem1.Size = New System.Drawing.Size(195, 24)
-        Me.ENCONDECOFFToolStripMenuItem1.Text = "ENC ON/DEC ON"
+        Me.ENCONDECONToolStripMenuItem.Name = "ENCONDECONToolStripMenuItem"
+        Me.ENCONDECONToolStripMenuItem.Size = New System.Drawing.Size(195, 24)
+        Me.ENCONDECONToolStripMenuItem.Text = "ENC ON/DEC ON"
         '
         'DuplexToolStripMenuItem
         '
-        Me.DuplexToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.DupOFFToolStripMenuItem, Me.DupToolStripMenuItem, Me.DupToolStripMenuItem1})
+        Me.DuplexToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.DupOFFToolStripMenuItem, Me.DupMinusToolStripMenuItem, Me.DupPlusToolStripMenuItem})
         Me.DuplexToolStripMenuItem.Name = "DuplexToolStripMenuItem"
         Me.DuplexToolStripMenuItem.Size = New System.Drawing.Size(49, 24)
         Me.DuplexToolStripMenuItem.Text = "Dup"
@@ -548,17 +548,17 @@ Partial Class Form1
         Me.DupOFFToolStripMenuItem.Size = New System.Drawing.Size(135, 24)
         Me.DupOFFToolStripMenuItem.Text = "Dup OFF"
         '
-        'DupToolStripMenuItem
+        'DupMinusToolStripMenuItem
         '
-        Me.DupToolStripMenuItem.Name = "DupToolStripMenuItem"
-        Me.DupToolStripMenuItem.Size = New System.Drawing.Size(135, 24)
-        Me.DupToolStripMenuItem.Text = "Dup --"
+        Me.DupMinusToolStripMenuItem.Name = "DupMinusToolStripMenuItem"
+        Me.DupMinusToolStripMenuItem.Size = New System.Drawing.Size(135, 24)
+        Me.DupMinusToolStripMenuItem.Text = "Dup --"
         '
-        'DupToolStripMenuItem1
+        'DupPlusToolStripMenuItem
         '
-        Me.DupToolStripMenuItem1.Name = "DupToolStripMenuItem1"
-        Me.DupToolStripMenuItem1.Size = New System.Drawing.Size(135, 24)
-        Me.DupToolStripMenuItem1.Text = "Dup ++"
+        Me.DupPlusToolStripMenuItem.Name = "DupPlusToolStripMenuItem"
+        Me.DupPlusToolStripMenuItem.Size = New System.Drawing.Size(135, 24)
+        Me.DupPlusToolStripMenuItem.Text = "Dup ++"
         '
         'WidthToolStripMenuItem
         '
@@ -622,13 +622,13 @@ Partial Class Form1
         Me.DigiBandToolStripMenuItem.Size = New System.Drawing.Size(87, 24)
         Me.DigiBandToolStripMenuItem.Text = "Digi Band"
         '
-        'AudioToolStripMenuItem
+        'GainSQToolStripMenuItem
         '
-        Me.AudioToolStripMenuItem.BackColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer))
-        Me.AudioToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.MuteToolStripMenuItem, Me.AudioToolStripMenuItem1, Me.RFMaxToolStripMenuItem, Me.RF50ToolStripMenuItem, Me.RF70ToolStripMenuItem, Me.SQ15ToolStripMenuItem, Me.SQ15ToolStripMenuItem1})
-        Me.AudioToolStripMenuItem.Name = "AudioToolStripMenuItem"
-        Me.AudioToolStripMenuItem.Size = New System.Drawing.Size(76, 24)
-        Me.AudioToolStripMenuItem.Text = "Gain/SQ"
+        Me.GainSQToolStripMenuItem.BackColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.GainSQToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.MuteToolStripMenuItem, Me.Audio20ToolStripMenuItem, Me.RFMaxToolStripMenuItem, Me.SQ100ToolStripMenuItem, Me.SQ12ToolStripMenuItem, Me.SQOpenToolStripMenuItem, Me.SQMoreToolStripMenuItem})
+        Me.GainSQToolStripMenuItem.Name = "GainSQToolStripMenuItem"
+        Me.GainSQToolStripMenuItem.Size = New System.Drawing.Size(76, 24)
+        Me.GainSQToolStripMenuItem.Text = "Gain/SQ"
         '
         'MuteToolStripMenuItem
         '
@@ -636,11 +636,11 @@ Partial Class Form1
         Me.MuteToolStripMenuItem.Size = New System.Drawing.Size(154, 24)
         Me.MuteToolStripMenuItem.Text = "Mute audio"
         '
-        'AudioToolStripMenuItem1
+        'Audio20ToolStripMenuItem
         '
-        Me.AudioToolStripMenuItem1.Name = "AudioToolStripMenuItem1"
-        Me.AudioToolStripMenuItem1.Size = New System.Drawing.Size(154, 24)
-        Me.AudioToolStripMenuItem1.Text = "Audio 20%"
+        Me.Audio20ToolStripMenuItem.Name = "Audio20ToolStripMenuItem"
+        Me.Audio20ToolStripMenuItem.Size = New System.Drawing.Size(154, 24)
+        Me.Audio20ToolStripMenuItem.Text = "Audio 20%"
         '
         'RFMaxToolStripMenuItem
         '
@@ -648,29 +648,29 @@ Partial Class Form1
         Me.RFMaxToolStripMenuItem.Size = New System.Drawing.Size(154, 24)
         Me.RFMaxToolStripMenuItem.Text = "RFG 100%"
         '
-        'RF50ToolStripMenuItem
+        'SQ100ToolStripMenuItem
         '
-        Me.RF50ToolStripMenuItem.Name = "RF50ToolStripMenuItem"
-        Me.RF50ToolStripMenuItem.Size = New System.Drawing.Size(154, 24)
-        Me.RF50ToolStripMenuItem.Text = "SQ 100%"
+        Me.SQ100ToolStripMenuItem.Name = "SQ100ToolStripMenuItem"
+        Me.SQ100ToolStripMenuItem.Size = New System.Drawing.Size(154, 24)
+        Me.SQ100ToolStripMenuItem.Text = "SQ 100%"
         '
-        'RF70ToolStripMenuItem
+        'SQ12ToolStripMenuItem
         '
-        Me.RF70ToolStripMenuItem.Name = "RF70ToolStripMenuItem"
-        Me.RF70ToolStripMenuItem.Size = New System.Drawing.Size(154, 24)
-        Me.RF70ToolStripMenuItem.Text = "SQ 12%"
+        Me.SQ12ToolStripMenuItem.Name = "SQ12ToolStripMenuItem"
+        Me.SQ12ToolStripMenuItem.Size = New System.Drawing.Size(154, 24)
+        Me.SQ12ToolStripMenuItem.Text = "SQ 12%"
         '
-        'SQ15ToolStripMenuItem
+        'SQOpenToolStripMenuItem
         '
-        Me.SQ15ToolStripMenuItem.Name = "SQ15ToolStripMenuItem"
-        Me.SQ15ToolStripMenuItem.Size = New System.Drawing.Size(154, 24)
-        Me.SQ15ToolStripMenuItem.Text = "SQ Open"
+        Me.SQOpenToolStripMenuItem.Name = "SQOpenToolStripMenuItem"
+        Me.SQOpenToolStripMenuItem.Size = New System.Drawing.Size(154, 24)
+        Me.SQOpenToolStripMenuItem.Text = "SQ Open"
         '
-        'SQ15ToolStripMenuItem1
+        'SQMoreToolStripMenuItem
         '
-        Me.SQ15ToolStripMenuItem1.Name = "SQ15ToolStripMenuItem1"
-        Me.SQ15ToolStripMenuItem1.Size = New System.Drawing.Size(154, 24)
-        Me.SQ15ToolStripMenuItem1.Text = "SQ ..."
+        Me.SQMoreToolStripMenuItem.Name = "SQMoreToolStripMenuItem"
+        Me.SQMoreToolStripMenuItem.Size = New System.Drawing.Size(154, 24)
+        Me.SQMoreToolStripMenuItem.Text = "SQ ..."
         '
         'Label3
         '
@@ -696,7 +696,7 @@ Partial Class Form1
         '
         Me.MenuStrip2.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(128, Byte), Integer))
         Me.MenuStrip2.Dock = System.Windows.Forms.DockStyle.None
-        Me.MenuStrip2.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.COMToolStripMenuItem, Me.MeterToolStripMenuItem, Me.RFPowerToolStripMenuItem, Me.TunerToolStripMenuItem, Me.ToolStripMenuItem1, Me.ToolStripMenuItem2, Me.PelvelinAndFT710ToolStripMenuItem})
+        Me.MenuStrip2.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.COMToolStripMenuItem, Me.MeterToolStripMenuItem, Me.RFPowerToolStripMenuItem, Me.TunerToolStripMenuItem, Me.TXToolStripMenuItem, Me.RadioToolStripMenuItem, Me.PelvelinAndFT710ToolStripMenuItem})
         Me.MenuStrip2.Location = New System.Drawing.Point(-3, 2)
         Me.MenuStrip2.Name = "MenuStrip2"
         Me.MenuStrip2.Size = New System.Drawing.Size(536, 28)
@@ -809,35 +809,35 @@ Partial Class Form1
         'RFPowerToolStripMenuItem
         '
         Me.RFPowerToolStripMenuItem.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(128, Byte), Integer))
-        Me.RFPowerToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.WattToolStripMenuItem6, Me.WattToolStripMenuItem7, Me.WattToolStripMenuItem8, Me.WattToolStripMenuItem9, Me.VíceToolStripMenuItem})
+        Me.RFPowerToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.Watt10ToolStripMenuItem, Me.Watt30ToolStripMenuItem, Me.Watt50ToolStripMenuItem, Me.Watt80ToolStripMenuItem, Me.VíceToolStripMenuItem})
         Me.RFPowerToolStripMenuItem.ForeColor = System.Drawing.Color.Black
         Me.RFPowerToolStripMenuItem.Name = "RFPowerToolStripMenuItem"
         Me.RFPowerToolStripMenuItem.Size = New System.Drawing.Size(82, 24)
         Me.RFPowerToolStripMenuItem.Text = "TX Power"
         '
-        'WattToolStripMenuItem6
+        'Watt10ToolStripMenuItem
         '
-        Me.WattToolStripMenuItem6.Name = "WattToolStripMenuItem6"
-        Me.WattToolStripMenuItem6.Size = New System.Drawing.Size(135, 24)
-        Me.WattToolStripMenuItem6.Text = "10 Watts"
+        Me.Watt10ToolStripMenuItem.Name = "Watt10ToolStripMenuItem"
+        Me.Watt10ToolStripMenuItem.Size = New System.Drawing.Size(135, 24)
+        Me.Watt10ToolStripMenuItem.Text = "10 Watts"
         '
-        'WattToolStripMenuItem7
+        'Watt30ToolStripMenuItem
         '
-        Me.WattToolStripMenuItem7.Name = "WattToolStripMenuItem7"
-        Me.WattToolStripMenuItem7.Size = New System.Drawing.Size(135, 24)
-        Me.WattToolStripMenuItem7.Text = "30 Watts"
+        Me.Watt30ToolStripMenuItem.Name = "Watt30ToolStripMenuItem"
+        Me.Watt30ToolStripMenuItem.Size = New System.Drawing.Size(135, 24)
+        Me.Watt30ToolStripMenuItem.Text = "30 Watts"
         '
-        'WattToolStripMenuItem8
+        'Watt50ToolStripMenuItem
         '
-        Me.WattToolStripMenuItem8.Name = "WattToolStripMenuItem8"
-        Me.WattToolStripMenuItem8.Size = New System.Drawing.Size(135, 24)
-        Me.WattToolStripMenuItem8.Text = "50 Watts"
+        Me.Watt50ToolStripMenuItem.Name = "Watt50ToolStripMenuItem"
+        Me.Watt50ToolStripMenuItem.Size = New System.Drawing.Size(135, 24)
+        Me.Watt50ToolStripMenuItem.Text = "50 Watts"
         '
-        'WattToolStripMenuItem9
+        'Watt80ToolStripMenuItem
         '
-        Me.WattToolStripMenuItem9.Name = "WattToolStripMenuItem9"
-        Me.WattToolStripMenuItem9.Size = New System.Drawing.Size(135, 24)
-        Me.WattToolStripMenuItem9.Text = "80 Watts"
+        Me.Watt80ToolStripMenuItem.Name = "Watt80ToolStripMenuItem"
+        Me.Watt80ToolStripMenuItem.Size = New System.Drawing.Size(135, 24)
+        Me.Watt80ToolStripMenuItem.Text = "80 Watts"
         '
         'VíceToolStripMenuItem
         '
@@ -873,14 +873,14 @@ Partial Class Form1
         Me.OFFToolStripMenuItem.Size = New System.Drawing.Size(109, 24)
         Me.OFFToolStripMenuItem.Text = "OFF"
         '
-        'ToolStripMenuItem1
+        'TXToolStripMenuItem
         '
-        Me.ToolStripMenuItem1.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(128, Byte), Integer))
-        Me.ToolStripMenuItem1.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.TXONToolStripMenuItem, Me.TXOFFToolStripMenuItem})
-        Me.ToolStripMenuItem1.ForeColor = System.Drawing.Color.Black
-        Me.ToolStripMenuItem1.Name = "ToolStripMenuItem1"
-        Me.ToolStripMenuItem1.Size = New System.Drawing.Size(95, 24)
-        Me.ToolStripMenuItem1.Text = "TX ON/OFF"
+        Me.TXToolStripMenuItem.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(128, Byte), Integer))
+        Me.TXToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.TXONToolStripMenuItem, Me.TXOFFToolStripMenuItem})
+        Me.TXToolStripMenuItem.ForeColor = System.Drawing.Color.Black
+        Me.TXToolStripMenuItem.Name = "TXToolStripMenuItem"
+        Me.TXToolStripMenuItem.Size = New System.Drawing.Size(95, 24)
+        Me.TXToolStripMenuItem.Text = "TX ON/OFF"
         '
         'TXONToolStripMenuItem
         '
@@ -895,13 +895,13 @@ Partial Class Form1
         Me.TXOFFToolStripMenuItem.Size = New System.Drawing.Size(124, 24)
         Me.TXOFFToolStripMenuItem.Text = "TX OFF"
         '
-        'ToolStripMenuItem2
+        'RadioToolStripMenuItem
         '
-        Me.ToolStripMenuItem2.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(128, Byte), Integer), CType(CType(0, Byte), Integer))
-        Me.ToolStripMenuItem2.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.RadioONToolStripMenuItem, Me.RadioOFFToolStripMenuItem})
-        Me.ToolStripMenuItem2.Name = "ToolStripMenuItem2"
-        Me.ToolStripMenuItem2.Size = New System.Drawing.Size(117, 24)
-        Me.ToolStripMenuItem2.Text = "Radio ON/OFF"
+        Me.RadioToolStripMenuItem.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(128, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.RadioToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.RadioONToolStripMenuItem, Me.RadioOFFToolStripMenuItem})
+        Me.RadioToolStripMenuItem.Name = "RadioToolStripMenuItem"
+        Me.RadioToolStripMenuItem.Size = New System.Drawing.Size(117, 24)
+        Me.RadioToolStripMenuItem.Text = "Radio ON/OFF"
         '
         'RadioONToolStripMenuItem
         '

@@ -157,7 +157,7 @@ Partial Public Class Form1
         Call FMsub()
     End Sub
 
-    Private Sub CTCSSToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles CTCSSToolStripMenuItem.Click
+    Private Sub ToneOFFToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ToneOFFToolStripMenuItem.Click
         Module1.Povel = "CT00;"
         Call Posli_Povel()
     End Sub
@@ -167,12 +167,12 @@ Partial Public Class Form1
         Call Posli_Povel()
     End Sub
 
-    Private Sub DupToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles DupToolStripMenuItem.Click
+    Private Sub DupMinusToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles DupMinusToolStripMenuItem.Click
         Module1.Povel = "OS02;"
         Call Posli_Povel()
     End Sub
 
-    Private Sub DupToolStripMenuItem1_Click(sender As Object, e As EventArgs) Handles DupToolStripMenuItem1.Click
+    Private Sub DupPlusToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles DupPlusToolStripMenuItem.Click
         Module1.Povel = "OS01;"
         Call Posli_Povel()
     End Sub
@@ -228,7 +228,7 @@ Partial Public Class Form1
         Module1.Povel = "CT02;"
         Call Posli_Povel()
     End Sub
-    Private Sub ENCONDECOFFToolStripMenuItem1_Click(sender As Object, e As EventArgs) Handles ENCONDECOFFToolStripMenuItem1.Click
+    Private Sub ENCONDECONToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ENCONDECONToolStripMenuItem.Click
         Module1.Povel = "CT01;"
         Call Posli_Povel()
     End Sub
@@ -342,17 +342,17 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub WattToolStripMenuItem7_Click(sender As Object, e As EventArgs) Handles WattToolStripMenuItem7.Click
+    Private Sub Watt30ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles Watt30ToolStripMenuItem.Click
         Module1.Povel = "PC030;"
         Call Posli_Povel()
     End Sub
 
-    Private Sub WattToolStripMenuItem8_Click(sender As Object, e As EventArgs) Handles WattToolStripMenuItem8.Click
+    Private Sub Watt50ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles Watt50ToolStripMenuItem.Click
         Module1.Povel = "PC050;"
         Call Posli_Povel()
     End Sub
 
-    Private Sub WattToolStripMenuItem9_Click(sender As Object, e As EventArgs) Handles WattToolStripMenuItem9.Click
+    Private Sub Watt80ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles Watt80ToolStripMenuItem.Click
         Module1.Povel = "PC080;"
         Call Posli_Povel()
     End Sub
@@ -361,7 +361,7 @@ Partial Public Class Form1
         Call Form3.Show()
     End Sub
 
-    Private Sub WattToolStripMenuItem6_Click(sender As Object, e As EventArgs) Handles WattToolStripMenuItem6.Click
+    Private Sub Watt10ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles Watt10ToolStripMenuItem.Click
         Module1.Povel = "PC010;"
         Call Posli_Povel()
     End Sub
@@ -375,7 +375,7 @@ Partial Public Class Form1
         Call Posli_Povel()
     End Sub
 
-    Private Sub AudioToolStripMenuItem1_Click(sender As Object, e As EventArgs) Handles AudioToolStripMenuItem1.Click
+    Private Sub Audio20ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles Audio20ToolStripMenuItem.Click
         Module1.Povel = "AG0042;"
         Call Posli_Povel()
     End Sub
@@ -385,25 +385,22 @@ Partial Public Class Form1
         Call Posli_Povel()
     End Sub
 
-    ''' <summary>
-    ''' Despite the RF names, this handler and the next send SQ commands, not RG.
-    ''' </summary>
-    Private Sub RF50ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles RF50ToolStripMenuItem.Click
+    Private Sub SQ100ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles SQ100ToolStripMenuItem.Click
         Module1.Povel = "SQ0100;"
         Call Posli_Povel()
     End Sub
 
-    Private Sub RF70ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles RF70ToolStripMenuItem.Click
+    Private Sub SQ12ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles SQ12ToolStripMenuItem.Click
         Module1.Povel = "SQ0012;"
         Call Posli_Povel()
     End Sub
 
-    Private Sub SQ15ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles SQ15ToolStripMenuItem.Click
+    Private Sub SQOpenToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles SQOpenToolStripMenuItem.Click
         Module1.Povel = "SQ0001;"
         Call Posli_Povel()
     End Sub
 
-    Private Sub SQ15ToolStripMenuItem1_Click(sender As Object, e As EventArgs) Handles SQ15ToolStripMenuItem1.Click
+    Private Sub SQMoreToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles SQMoreToolStripMenuItem.Click
         Call Form4.Show()
     End Sub
 

@@ -23,27 +23,27 @@ Partial Class Form1
     Friend WithEvents Label4 As System.Windows.Forms.Label
     Friend WithEvents MenuStrip2 As System.Windows.Forms.MenuStrip
     Friend WithEvents DigiBandToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents AudioToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GainSQToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents MuteToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents AudioToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Audio20ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents RFMaxToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents RF50ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents RF70ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents SQ15ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents SQ15ToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SQ100ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SQ12ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SQOpenToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SQMoreToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents TunerToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents StartToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ONToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents OFFToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripMenuItem2 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TXToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents RadioToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents TXONToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents TXOFFToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents RadioONToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents RadioOFFToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents RFPowerToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents WattToolStripMenuItem6 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents WattToolStripMenuItem7 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents WattToolStripMenuItem8 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Watt10ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Watt30ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Watt50ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
 
 End Class

@@ -11,7 +11,7 @@ Partial Public Class Form1
     'Required by the Windows Form Designer
     Private components As System.ComponentModel.IContainer
 
-    Friend WithEvents WattToolStripMenuItem9 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Watt80ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents VíceToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents PelvelinAndFT710ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents AboutPelvelinToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem

@@ -37,21 +37,21 @@ Public Class MainWindowTests
             (Function(f) f.PREAMP1ToolStripMenuItem, "PA01;"), (Function(f) f.PREAMP2ToolStripMenuItem, "PA02;"),
             (Function(f) f.PREAMPOFFToolStripMenuItem, "PA00;"), (Function(f) f.ATT6DBToolStripMenuItem, "RA01;"),
             (Function(f) f.ATT12dBToolStripMenuItem, "RA02;"), (Function(f) f.ATT18DBToolStripMenuItem, "RA03;"),
-            (Function(f) f.ATTOFFToolStripMenuItem, "RA00;"), (Function(f) f.CTCSSToolStripMenuItem, "CT00;"),
-            (Function(f) f.ENCONDECOFFToolStripMenuItem, "CT02;"), (Function(f) f.ENCONDECOFFToolStripMenuItem1, "CT01;"),
-            (Function(f) f.DupOFFToolStripMenuItem, "OS00;"), (Function(f) f.DupToolStripMenuItem, "OS02;"),
-            (Function(f) f.DupToolStripMenuItem1, "OS01;"), (Function(f) f.HzToolStripMenuItem, "SH0003;"),
+            (Function(f) f.ATTOFFToolStripMenuItem, "RA00;"), (Function(f) f.ToneOFFToolStripMenuItem, "CT00;"),
+            (Function(f) f.ENCONDECOFFToolStripMenuItem, "CT02;"), (Function(f) f.ENCONDECONToolStripMenuItem, "CT01;"),
+            (Function(f) f.DupOFFToolStripMenuItem, "OS00;"), (Function(f) f.DupMinusToolStripMenuItem, "OS02;"),
+            (Function(f) f.DupPlusToolStripMenuItem, "OS01;"), (Function(f) f.HzToolStripMenuItem, "SH0003;"),
             (Function(f) f.HzToolStripMenuItem1, "SH0006;"), (Function(f) f.HzToolStripMenuItem2, "SH0011;"),
             (Function(f) f.HzToolStripMenuItem3, "SH0013;"), (Function(f) f.HzToolStripMenuItem4, "SH0017;"),
             (Function(f) f.HzToolStripMenuItem5, "SH0020;"), (Function(f) f.HzToolStripMenuItem6, "SH0022;"),
             (Function(f) f.HzToolStripMenuItem7, "SH0023;"), (Function(f) f.MuteToolStripMenuItem, "AG0000;"),
-            (Function(f) f.AudioToolStripMenuItem1, "AG0042;"), (Function(f) f.RFMaxToolStripMenuItem, "RG0255;"),
-            (Function(f) f.RF50ToolStripMenuItem, "SQ0100;"), (Function(f) f.RF70ToolStripMenuItem, "SQ0012;"),
-            (Function(f) f.SQ15ToolStripMenuItem, "SQ0001;"), (Function(f) f.PowerToolStripMenuItem, "MS00;"),
+            (Function(f) f.Audio20ToolStripMenuItem, "AG0042;"), (Function(f) f.RFMaxToolStripMenuItem, "RG0255;"),
+            (Function(f) f.SQ100ToolStripMenuItem, "SQ0100;"), (Function(f) f.SQ12ToolStripMenuItem, "SQ0012;"),
+            (Function(f) f.SQOpenToolStripMenuItem, "SQ0001;"), (Function(f) f.PowerToolStripMenuItem, "MS00;"),
             (Function(f) f.SWRToolStripMenuItem, "MS50;"), (Function(f) f.ALCToolStripMenuItem, "MS20;"),
-            (Function(f) f.VDdToolStripMenuItem, "MS30;"), (Function(f) f.WattToolStripMenuItem6, "PC010;"),
-            (Function(f) f.WattToolStripMenuItem7, "PC030;"), (Function(f) f.WattToolStripMenuItem8, "PC050;"),
-            (Function(f) f.WattToolStripMenuItem9, "PC080;"), (Function(f) f.StartToolStripMenuItem, "AC003;"),
+            (Function(f) f.VDdToolStripMenuItem, "MS30;"), (Function(f) f.Watt10ToolStripMenuItem, "PC010;"),
+            (Function(f) f.Watt30ToolStripMenuItem, "PC030;"), (Function(f) f.Watt50ToolStripMenuItem, "PC050;"),
+            (Function(f) f.Watt80ToolStripMenuItem, "PC080;"), (Function(f) f.StartToolStripMenuItem, "AC003;"),
             (Function(f) f.ONToolStripMenuItem, "AC001;"), (Function(f) f.OFFToolStripMenuItem, "AC000;"),
             (Function(f) f.TXONToolStripMenuItem, "TX1;"), (Function(f) f.TXOFFToolStripMenuItem, "TX0;"),
             (Function(f) f.RadioONToolStripMenuItem, "PS1;"), (Function(f) f.RadioOFFToolStripMenuItem, "PS0;")}
@@ -146,7 +146,7 @@ Public Class MainWindowTests
                                    App.Forms.Form3.Close()
                                End Sub))
             Assert.True(failed(Sub()
-                                   App.Forms.Form1.SQ15ToolStripMenuItem1.PerformClick()
+                                   App.Forms.Form1.SQMoreToolStripMenuItem.PerformClick()
                                    App.Forms.Form4.Button3.PerformClick()
                                    App.Forms.Form4.Close()
                                End Sub))
@@ -177,7 +177,7 @@ Public Class MainWindowTests
     <Fact>
     Public Sub Squelch_window_sends_SQ_with_four_digits()
         Assert.Equal({"SQ0007;", "SQ0030;"}, Program.Sent(Sub()
-                                                              App.Forms.Form1.SQ15ToolStripMenuItem1.PerformClick()
+                                                              App.Forms.Form1.SQMoreToolStripMenuItem.PerformClick()
                                                               App.Forms.Form4.NumericUpDown1.Value = 7
                                                               App.Forms.Form4.Button3.PerformClick()
                                                               App.Forms.Form4.NumericUpDown1.Value = 30
