@@ -38,7 +38,7 @@ Partial Public Class Form1
         ' Drops the last character of the reply. An empty reply, also after a failure, has nothing
         ' to copy.
         If Module1.OdpovedTCP = "" Then Exit Sub
-        Module1.ModeSDR = Module1.OdpovedTCP.Substring(0, (Module1.OdpovedTCP.Length) - 1)
+        Module1.ModeSDR = Module1.OdpovedTCP.Substring(0, Module1.OdpovedTCP.Length - 1)
         ' Only five SDR modes are mapped. Note that SDR "WFM" becomes MD04 labelled FM, while SDR
         ' "FM" becomes MD0B labelled FM-N. Any other mode leaves Label1 unchanged and sends no
         ' mode command.
@@ -71,7 +71,7 @@ Partial Public Class Form1
 
         ' Same trailing-character strip as the mode reply, and the same stop on an empty reply.
         If Module1.OdpovedTCP = "" Then Exit Sub
-        Module1.FvfoSDR = Module1.OdpovedTCP.Substring(0, (Module1.OdpovedTCP.Length) - 1)
+        Module1.FvfoSDR = Module1.OdpovedTCP.Substring(0, Module1.OdpovedTCP.Length - 1)
 
         ' Left-pads the frequency digits to nine after "FA". For example, "7074000" (7 digits)
         ' becomes "FA007074000;" and "14074000" (8 digits) becomes "FA014074000;". Lengths under 4

@@ -62,32 +62,15 @@ Module Module1
     ''' needs at least ten characters. "FA014074000;" shows 0 1 4 0 7 4 0 0.
     ''' </summary>
     Sub NastavDisplay()
-        Dim index As Integer
-        index = 0
-        Dim pozn As Char = Povel.Chars(index)
         Form1.NumericUpDown1.Value = 0
-        index = 3
-        Dim pozn3 As Char = Povel.Chars(index)
         ' A non-digit gives -1 from GetNumericValue.
-        Form1.NumericUpDown2.Value = CInt(Char.GetNumericValue(pozn3))
-        index = 4
-        Dim pozn4 As Char = Povel.Chars(index)
-        Form1.NumericUpDown3.Value = CInt(Char.GetNumericValue(pozn4))
-        index = 5
-        Dim pozn5 As Char = Povel.Chars(index)
-        Form1.NumericUpDown4.Value = CInt(Char.GetNumericValue(pozn5))
-        index = 6
-        Dim pozn6 As Char = Povel.Chars(index)
-        Form1.NumericUpDown5.Value = CInt(Char.GetNumericValue(pozn6))
-        index = 7
-        Dim pozn7 As Char = Povel.Chars(index)
-        Form1.NumericUpDown6.Value = CInt(Char.GetNumericValue(pozn7))
-        index = 8
-        Dim pozn8 As Char = Povel.Chars(index)
-        Form1.NumericUpDown7.Value = CInt(Char.GetNumericValue(pozn8))
-        index = 9
-        Dim pozn9 As Char = Povel.Chars(index)
-        Form1.NumericUpDown8.Value = CInt(Char.GetNumericValue(pozn9))
+        Form1.NumericUpDown2.Value = CInt(Char.GetNumericValue(Povel.Chars(3)))
+        Form1.NumericUpDown3.Value = CInt(Char.GetNumericValue(Povel.Chars(4)))
+        Form1.NumericUpDown4.Value = CInt(Char.GetNumericValue(Povel.Chars(5)))
+        Form1.NumericUpDown5.Value = CInt(Char.GetNumericValue(Povel.Chars(6)))
+        Form1.NumericUpDown6.Value = CInt(Char.GetNumericValue(Povel.Chars(7)))
+        Form1.NumericUpDown7.Value = CInt(Char.GetNumericValue(Povel.Chars(8)))
+        Form1.NumericUpDown8.Value = CInt(Char.GetNumericValue(Povel.Chars(9)))
 
     End Sub
     ''' <summary>
@@ -97,31 +80,14 @@ Module Module1
         ' An empty reply displays as all zeros instead of failing on Chars.
         If Fvfoa.Length = 0 Then Fvfoa = "FA000000000;"
 
-        Dim index As Integer
-        index = 0
-        Dim pozn As Char = Fvfoa.Chars(index)
         Form1.NumericUpDown1.Value = 0
-        index = 3
-        Dim pozn3 As Char = Fvfoa.Chars(index)
-        Form1.NumericUpDown2.Value = CInt(Char.GetNumericValue(pozn3))
-        index = 4
-        Dim pozn4 As Char = Fvfoa.Chars(index)
-        Form1.NumericUpDown3.Value = CInt(Char.GetNumericValue(pozn4))
-        index = 5
-        Dim pozn5 As Char = Fvfoa.Chars(index)
-        Form1.NumericUpDown4.Value = CInt(Char.GetNumericValue(pozn5))
-        index = 6
-        Dim pozn6 As Char = Fvfoa.Chars(index)
-        Form1.NumericUpDown5.Value = CInt(Char.GetNumericValue(pozn6))
-        index = 7
-        Dim pozn7 As Char = Fvfoa.Chars(index)
-        Form1.NumericUpDown6.Value = CInt(Char.GetNumericValue(pozn7))
-        index = 8
-        Dim pozn8 As Char = Fvfoa.Chars(index)
-        Form1.NumericUpDown7.Value = CInt(Char.GetNumericValue(pozn8))
-        index = 9
-        Dim pozn9 As Char = Fvfoa.Chars(index)
-        Form1.NumericUpDown8.Value = CInt(Char.GetNumericValue(pozn9))
+        Form1.NumericUpDown2.Value = CInt(Char.GetNumericValue(Fvfoa.Chars(3)))
+        Form1.NumericUpDown3.Value = CInt(Char.GetNumericValue(Fvfoa.Chars(4)))
+        Form1.NumericUpDown4.Value = CInt(Char.GetNumericValue(Fvfoa.Chars(5)))
+        Form1.NumericUpDown5.Value = CInt(Char.GetNumericValue(Fvfoa.Chars(6)))
+        Form1.NumericUpDown6.Value = CInt(Char.GetNumericValue(Fvfoa.Chars(7)))
+        Form1.NumericUpDown7.Value = CInt(Char.GetNumericValue(Fvfoa.Chars(8)))
+        Form1.NumericUpDown8.Value = CInt(Char.GetNumericValue(Fvfoa.Chars(9)))
 
     End Sub
 
